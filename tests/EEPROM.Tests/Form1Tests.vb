@@ -39,7 +39,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ReadShowsTheLastWrittenLengthInAtLeastTenBytes()
+    Public Sub ReadShowsTheLastWrittenLength()
         Using form As New Form1()
             form.Show()
             WriteAt(form, "100", "EEPROM stand-in")
@@ -48,8 +48,18 @@ Public Class Form1Tests
 
             WriteAt(form, "100", "abc")
             Click(form, "btnEEPROM_Read")
-            ' The 10-byte buffer's 7 zero bytes follow; Mono's TextBox cuts the text at the first.
-            Assert.Equal("abc", form.Controls("txtbEEPROM_Read").Text.TrimEnd(ChrW(0)))
+            Assert.Equal("abc", form.Controls("txtbEEPROM_Read").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WriteAndReadPassOverAnIndexThatIsNoNumber()
+        Using form As New Form1()
+            form.Show()
+            WriteAt(form, "-1", "abc")
+            form.Controls("txtbEEPROM_Index").Text = "x"
+            Click(form, "btnEEPROM_Read")
+            Assert.Equal("0", form.Controls("txtbEEPROM_Read").Text)
         End Using
     End Sub
 End Class
