@@ -8,7 +8,7 @@ Partial Public Class Form1
     End Sub 'Main
 
     Private Sub btnEEPROM_Write_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEEPROM_Write.Click
-        Dim Buff(9) As Byte
+        Dim Buff As Byte()
         Dim Index As UInt32
         If Not UInt32.TryParse(txtbEEPROM_Index.Text, Index) Then Return
         Buff = System.Text.Encoding.ASCII.GetBytes(txtbEEPROM_Write.Text)
